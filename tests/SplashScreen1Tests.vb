@@ -91,6 +91,10 @@ Public Class SplashScreen1Tests
         Assert.True(Answer(Item("SaveAsToolStripMenuItem"), path))
         Assert.Equal(f.Controls("tb").Text, File.ReadAllText(path))
         Assert.Equal(path, f.filetitle)
+        Dim saved = File.ReadAllText(path)
+        f.Controls("tb").Text = "changed"
+        Assert.True(Answer(Item("SaveAsToolStripMenuItem"), Nothing))
+        Assert.Equal(saved, File.ReadAllText(path))
     End Sub
 
     <Fact>
