@@ -28,7 +28,7 @@ Partial Class SplashScreen1
         Me.DalvaBexSite = New System.Windows.Forms.ToolStripMenuItem()
         Me.HideIt = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.logo = New System.Windows.Forms.PictureBox()
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.sfd = New System.Windows.Forms.SaveFileDialog()
@@ -76,7 +76,7 @@ Partial Class SplashScreen1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DalvaBexSite, Me.HideIt, Me.SaveAsToolStripMenuItem, Me.SToolStripMenuItem, Me.OpenToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DalvaBexSite, Me.HideIt, Me.SaveAsToolStripMenuItem, Me.SaveToolStripMenuItem, Me.OpenToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(219, 136)
         '
@@ -98,11 +98,11 @@ Partial Class SplashScreen1
         Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(218, 22)
         Me.SaveAsToolStripMenuItem.Text = "Save As..."
         '
-        'SToolStripMenuItem
+        'SaveToolStripMenuItem
         '
-        Me.SToolStripMenuItem.Name = "SToolStripMenuItem"
-        Me.SToolStripMenuItem.Size = New System.Drawing.Size(218, 22)
-        Me.SToolStripMenuItem.Text = "Save"
+        Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
+        Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(218, 22)
+        Me.SaveToolStripMenuItem.Text = "Save"
         '
         'logo
         '
@@ -158,7 +158,7 @@ Partial Class SplashScreen1
     Friend WithEvents DalvaBexSite As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HideIt As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents sfd As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ofd As System.Windows.Forms.OpenFileDialog

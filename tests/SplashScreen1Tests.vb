@@ -100,10 +100,10 @@ Public Class SplashScreen1Tests
     <Fact>
     Public Sub SaveAsksOnceThenWritesTheRememberedFile()
         f.Controls("tb").Text = "first"
-        Assert.True(Answer(Item("SToolStripMenuItem"), path))
+        Assert.True(Answer(Item("SaveToolStripMenuItem"), path))
         Assert.Equal("first", File.ReadAllText(path))
         f.Controls("tb").Text = "second"
-        Assert.False(Answer(Item("SToolStripMenuItem"), Nothing))
+        Assert.False(Answer(Item("SaveToolStripMenuItem"), Nothing))
         Assert.Equal("second", File.ReadAllText(path))
     End Sub
 
@@ -113,7 +113,7 @@ Public Class SplashScreen1Tests
         Assert.True(Answer(Item("OpenToolStripMenuItem"), path))
         Assert.Equal("opened note", f.Controls("tb").Text)
         f.Controls("tb").Text = "changed"
-        Assert.False(Answer(Item("SToolStripMenuItem"), Nothing))
+        Assert.False(Answer(Item("SaveToolStripMenuItem"), Nothing))
         Assert.Equal("changed", File.ReadAllText(path))
     End Sub
 End Class
