@@ -18,7 +18,7 @@ Public Class SplashScreen1Tests
     End Sub
 
     Private Function Item(ByVal name As String) As ToolStripItem
-        Return CType(f.Controls("logo"), PictureBox).ContextMenuStrip.Items(name)
+        Return f.Controls("logo").ContextMenuStrip.Items(name)
     End Function
 
     ' Clicks the item and answers the file dialog it opens with fileName, or cancels it when fileName is
@@ -32,10 +32,10 @@ Public Class SplashScreen1Tests
                                t.Stop()
                                asked = True
                                If fileName Is Nothing Then
-                                   CType(d.CancelButton, Button).PerformClick()
+                                   d.CancelButton.PerformClick()
                                Else
                                    d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                                   CType(d.AcceptButton, Button).PerformClick()
+                                   d.AcceptButton.PerformClick()
                                End If
                            End Sub
         t.Start()
